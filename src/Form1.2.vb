@@ -1,0 +1,322 @@
+Imports System
+Imports System.Drawing
+Imports System.Drawing.Font
+Imports System.Windows
+Imports System.IO 'Comes with open file also for minor errors
+Partial Public Class Form1
+    Inherits System.Windows.Forms.Form
+
+    ''' <summary>
+    ''' This is the same as OrangeToolStripMenuItem3_Click. Keep the two in step.
+    ''' </summary>
+    Private Sub OrangeToolStripMenuItem1_Click(sender As Object, e As EventArgs)
+        'Make the text orange 
+        If RichTextBox1.SelectionLength = 0 Then
+            RichTextBox1.SelectionLength = 0
+            ' With nothing selected, the colour applies to text typed next at the caret.
+            RichTextBox1.SelectionColor = System.Drawing.Color.Orange
+            ' Focus goes back to the text box after the menu click, so typing continues in orange.
+            RichTextBox1.Focus()
+            RichTextBox1.SelectionColor = System.Drawing.Color.Orange
+        Else
+
+            RichTextBox1.SelectionColor = System.Drawing.Color.Orange
+        End If
+    End Sub
+
+    Private Sub OrangeToolStripMenuItem3_Click(sender As Object, e As EventArgs)
+        'Make the text orange 
+        If RichTextBox1.SelectionLength = 0 Then
+            RichTextBox1.SelectionLength = 0
+            RichTextBox1.SelectionColor = System.Drawing.Color.Orange
+            RichTextBox1.Focus()
+            RichTextBox1.SelectionColor = System.Drawing.Color.Orange
+        Else
+
+            RichTextBox1.SelectionColor = System.Drawing.Color.Orange
+        End If
+    End Sub
+
+
+    Private Sub OpenToolStripMenuItem_Click(sender As Object, e As EventArgs)
+        Dim myStream As Stream = Nothing
+        Dim openFileDialog1 As New OpenFileDialog()
+        'Chose initial directory
+        'Make a filter
+        openFileDialog1.InitialDirectory = "c:\"
+        openFileDialog1.Filter = "Bell Write Document (*.bwd)|*.bwd|Rich Text Files (*.rtf)|*.rtf|Text File (*.txt)|*.txt"
+        ' Index 2 makes Rich Text Files the filter selected when the dialog first appears.
+        openFileDialog1.FilterIndex = 2
+        openFileDialog1.RestoreDirectory = True
+        'What happens if the dialog is opened..
+        If openFileDialog1.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
+            Try
+                ' The content is read by file name, not through this stream. The stream only has
+                ' to open, and the Finally closes it whether or not reading succeeds.
+                myStream = openFileDialog1.OpenFile()
+                If (myStream IsNot Nothing) Then
+                    ' FilterIndex is 1-based and, after the dialog closes, holds the user's
+                    ' choice. Index 3 is the Text File entry only because of the order in the
+                    ' Filter string. The save handler relies on the same order.
+                    If openFileDialog1.FilterIndex = 3 Then
+                        '(A) If the selected filter index is 3 (from text), then read to rich text box.
+                        'Otherwise (surely RTF), load as rich text
+                        RichTextBox1.Text = System.IO.File.ReadAllText(openFileDialog1.FileName)
+                    Else
+                        ' The .bwd and .rtf filters both load as RTF, because saving writes the
+                        ' Rtf property for both. If the file is not valid RTF, setting Rtf throws
+                        ' an ArgumentException, and the Catch below reports it.
+                        RichTextBox1.Rtf = System.IO.File.ReadAllText(openFileDialog1.FileName)
+                    End If
+                End If
+            Catch ex As Exception
+                'Error..
+                MessageBox.Show("Cannot read file from disk. Original error: " & ex.Message)
+            Finally
+                'So the file won't cause problem any more
+                ' Check this again, since we need to make sure we didn't throw an exception on open.
+                If (myStream IsNot Nothing) Then
+                    ' This runs after a failed read too, so the file is released either way.
+                    myStream.Close()
+                End If
+            End Try
+        End If
+    End Sub
+
+    Private Sub SaveToolStripMenuItem_Click(sender As Object, e As EventArgs)
+        ' Creates a SaveFileDialog to request a path and filename to save to.
+        Dim myStream As Stream
+        'Initialize a new save locator
+        Dim saveFileDialog1 As New SaveFileDialog()
+        'Filters...
+        saveFileDialog1.Filter = "Bell Write Document (*.bwd)|*.bwd|Rich Text Files (*.rtf)|*.rtf|Text File (*.txt)|*.txt"
+        'FilterIndex property represents the index of the filter currently selected in the file dialog box. 
+        saveFileDialog1.FilterIndex = 1 'This sets the filter index so when saving a file already opened, it will be the default selection
+        'Property to save to the last directory the user was using
+        saveFileDialog1.RestoreDirectory = True
+        'Action to take when the save is completed
+        If saveFileDialog1.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
+            'This makes sure a file name is selected, else it will give an error
+            myStream = saveFileDialog1.OpenFile()
+            'Dialog result is OK if a file name is chosen and Cancel Otherwise..
+            If (myStream IsNot Nothing) Then
+                ' The stream must be closed before WriteAllText opens the same path again.
+                ' OpenFile has already created the file, so it exists and is empty at this point.
+                myStream.Close()
+                'Save as RichText or As Text File//Mind the indexing
+                If saveFileDialog1.FilterIndex = 3 Then
+                    ' Filter 3 writes only the plain characters, so all formatting, colour and
+                    ' bullets are lost.
+                    System.IO.File.WriteAllText(saveFileDialog1.FileName, RichTextBox1.Text)
+                Else
+                    ' Filter 1 (.bwd) and filter 2 (.rtf) both write RTF markup, so a .bwd file
+                    ' holds exactly what an .rtf file would.
+                    System.IO.File.WriteAllText(saveFileDialog1.FileName, RichTextBox1.Rtf)
+                End If
+                Dim info As New System.IO.FileInfo(saveFileDialog1.FileName)
+
+            End If
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' The direction applies to the whole box. ToolStripButton4 and the right-to-left item are
+    ''' checked together, and ToolStripButton3 and the left-to-right item are cleared, so only one
+    ''' direction shows as active.
+    ''' </summary>
+    Private Sub MakeTheTextRighttoleftToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles MakeTheTextRighttoleftToolStripMenuItem.Click
+        ToolStripButton4.CheckState = CheckState.Checked
+        MakeTheTextRighttoleftToolStripMenuItem.CheckState = CheckState.Checked
+        RichTextBox1.RightToLeft = RightToLeft.Yes
+        ToolStripButton3.CheckState = CheckState.Unchecked
+        MakeTheTextLefttorightToolStripMenuItem.CheckState = CheckState.Unchecked
+    End Sub
+
+    Private Sub MakeTheTextLefttorightToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles MakeTheTextLefttorightToolStripMenuItem.Click
+        ToolStripButton4.CheckState = CheckState.Unchecked
+        MakeTheTextRighttoleftToolStripMenuItem.CheckState = CheckState.Unchecked
+        RichTextBox1.RightToLeft = RightToLeft.No
+        ToolStripButton3.CheckState = CheckState.Checked
+        MakeTheTextLefttorightToolStripMenuItem.CheckState = CheckState.Checked
+        ToolStripButton3.CheckState = CheckState.Checked
+    End Sub
+
+    Private Sub SearchTextInTheDocumentToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs)
+        ' Show is modeless, so the document stays editable while the search dialog is open.
+        Dialog1.Show()
+    End Sub
+
+    Private Sub RichTextBox1_KeyPress(sender As System.Object, e As System.Windows.Forms.KeyPressEventArgs) Handles RichTextBox1.KeyPress
+        ' Character 13 is the carriage return that Enter sends. KeyPress runs before the line
+        ' break is inserted, so the bullet setting goes on the paragraph that holds the caret.
+        If Asc(e.KeyChar) = 13 Then
+            ' The checked state of ToolStripButton6 is read on every Enter. It is the only flag
+            ' that decides bullets.
+            If ToolStripButton6.CheckState = CheckState.Checked Then
+                RichTextBox1.SelectionBullet = True
+            Else
+                RichTextBox1.SelectionBullet = False
+            End If
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' This only flips ToolStripButton6. Nothing changes in the text until the next Enter.
+    ''' </summary>
+    Private Sub BulletlistTheTextWhenPressingEnterToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs)
+        If ToolStripButton6.CheckState = CheckState.Checked Then
+            ToolStripButton6.CheckState = CheckState.Unchecked
+        Else
+            ToolStripButton6.CheckState = CheckState.Checked
+        End If
+    End Sub
+
+    Private Sub CutTheSelectedTextToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs)
+        RichTextBox1.Cut()
+    End Sub
+
+    Private Sub CopyTheSelectedTextToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs)
+        RichTextBox1.Copy()
+    End Sub
+
+    Private Sub PasteTextToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs)
+        RichTextBox1.Paste()
+    End Sub
+
+
+    Private Sub ToolStripButton12_Click(sender As System.Object, e As System.EventArgs)
+        With RichTextBox1
+            ' With Option Strict off, the masked FontStyle becomes a Boolean. Any nonzero result
+            ' means the style is set.
+            If .SelectionFont.Style And FontStyle.Bold Then
+                ' And Not clears only the bold bit and keeps the others. For example, Bold|Italic
+                ' is 1|2 = 3, and 3 And Not 1 = 2, which leaves Italic.
+                .SelectionFont = New Font(.SelectionFont, .SelectionFont.Style And Not FontStyle.Bold)
+                ' The toolbar button and the menu item are set to the same state, so whichever one
+                ' is clicked, both show the current style.
+                ToolStripButton12.CheckState = CheckState.Unchecked
+                BoldTextToolStripMenuItem.CheckState = CheckState.Unchecked
+            Else
+                .SelectionFont = New Font(RichTextBox1.SelectionFont, .SelectionFont.Style Or FontStyle.Bold)
+                ToolStripButton12.CheckState = CheckState.Checked
+                BoldTextToolStripMenuItem.CheckState = CheckState.Checked
+            End If
+            ' Focus returns to the text box after a toolbar or menu click, so the user can keep
+            ' typing.
+            .Focus()
+        End With
+    End Sub
+
+
+    ''' <summary>
+    ''' This is the same as ToolStripButton12_Click. Change both together so the two entry points
+    ''' behave alike.
+    ''' </summary>
+    Private Sub BoldTextToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs)
+
+        With RichTextBox1
+            If .SelectionFont.Style And FontStyle.Bold Then
+                .SelectionFont = New Font(.SelectionFont, .SelectionFont.Style And Not FontStyle.Bold)
+                ToolStripButton12.CheckState = CheckState.Unchecked
+                BoldTextToolStripMenuItem.CheckState = CheckState.Unchecked
+            Else
+                .SelectionFont = New Font(RichTextBox1.SelectionFont, .SelectionFont.Style Or FontStyle.Bold)
+                ToolStripButton12.CheckState = CheckState.Checked
+                BoldTextToolStripMenuItem.CheckState = CheckState.Checked
+            End If
+            .Focus()
+        End With
+    End Sub
+
+    Private Sub ItalicTextToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs)
+        'Make the text IrteMILks
+        With RichTextBox1
+            If .SelectionFont.Style And FontStyle.Italic Then
+                .SelectionFont = New Font(.SelectionFont, .SelectionFont.Style And Not FontStyle.Italic)
+                ItalicTextToolStripMenuItem.CheckState = CheckState.Unchecked
+                ToolStripButton13.CheckState = CheckState.Unchecked
+            Else
+                .SelectionFont = New Font(RichTextBox1.SelectionFont, .SelectionFont.Style Or FontStyle.Italic)
+                ToolStripButton13.CheckState = CheckState.Checked
+                ItalicTextToolStripMenuItem.CheckState = CheckState.Checked
+
+            End If
+            .Focus()
+        End With
+    End Sub
+
+
+    ''' <summary>
+    ''' This is the same as ItalicTextToolStripMenuItem_Click. Keep the two in step.
+    ''' </summary>
+    Private Sub ToolStripButton13_Click(sender As System.Object, e As System.EventArgs)
+        'Make the text IrteMILks
+        With RichTextBox1
+            If .SelectionFont.Style And FontStyle.Italic Then
+                .SelectionFont = New Font(.SelectionFont, .SelectionFont.Style And Not FontStyle.Italic)
+                ItalicTextToolStripMenuItem.CheckState = CheckState.Unchecked
+                ToolStripButton13.CheckState = CheckState.Unchecked
+            Else
+                .SelectionFont = New Font(RichTextBox1.SelectionFont, .SelectionFont.Style Or FontStyle.Italic)
+                ToolStripButton13.CheckState = CheckState.Checked
+                ItalicTextToolStripMenuItem.CheckState = CheckState.Checked
+            End If
+            .Focus()
+        End With
+    End Sub
+
+
+
+
+    Private Sub ToolStripButton14_Click(sender As System.Object, e As System.EventArgs)
+        'Underlines, with a different method!
+        If RichTextBox1.SelectionFont.Style And FontStyle.Underline Then
+            RichTextBox1.SelectionFont = New Font(RichTextBox1.SelectionFont, RichTextBox1.SelectionFont.Style And Not FontStyle.Underline)
+            ToolStripButton14.CheckState = CheckState.Unchecked
+            UnderLineTextToolStripMenuItem.CheckState = CheckState.Unchecked
+        Else
+            RichTextBox1.SelectionFont = New Font(RichTextBox1.SelectionFont, RichTextBox1.SelectionFont.Style Or FontStyle.Underline)
+            ToolStripButton14.CheckState = CheckState.Checked
+            UnderLineTextToolStripMenuItem.CheckState = CheckState.Checked
+        End If
+        RichTextBox1.Focus()
+
+    End Sub
+
+    ''' <summary>
+    ''' This is the same as ToolStripButton14_Click. Keep the two in step.
+    ''' </summary>
+    Private Sub UnderLineTextToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs)
+        'Underlines, with a different method!
+        If RichTextBox1.SelectionFont.Style And FontStyle.Underline Then
+            RichTextBox1.SelectionFont = New Font(RichTextBox1.SelectionFont, RichTextBox1.SelectionFont.Style And Not FontStyle.Underline)
+            ToolStripButton14.CheckState = CheckState.Unchecked
+            UnderLineTextToolStripMenuItem.CheckState = CheckState.Unchecked
+        Else
+            RichTextBox1.SelectionFont = New Font(RichTextBox1.SelectionFont, RichTextBox1.SelectionFont.Style Or FontStyle.Underline)
+            ToolStripButton14.CheckState = CheckState.Checked
+            UnderLineTextToolStripMenuItem.CheckState = CheckState.Checked
+        End If
+        RichTextBox1.Focus()
+
+    End Sub
+
+    Private Sub StrikeoutTextToolStripMenuItem_Click(sender As Object, e As EventArgs)
+        With RichTextBox1
+            If .SelectionFont.Style And FontStyle.Strikeout Then
+                .SelectionFont = New Font(.SelectionFont, .SelectionFont.Style And Not FontStyle.Strikeout)
+                StrikeoutTextToolStripMenuItem.CheckState = CheckState.Unchecked
+                ToolStripButton15.CheckState = CheckState.Unchecked
+            Else
+                ' Or adds strikeout to the styles already present. For example, Bold (1) Or
+                ' Strikeout (8) = 9.
+                .SelectionFont = New Font(.SelectionFont, .SelectionFont.Style Or FontStyle.Strikeout)
+                StrikeoutTextToolStripMenuItem.CheckState = CheckState.Checked
+                ToolStripButton15.CheckState = CheckState.Checked
+            End If
+            .Focus()
+        End With
+    End Sub
+
+
+End Class
