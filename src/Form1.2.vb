@@ -9,7 +9,8 @@ Partial Public Class Form1
     ''' <summary>
     ''' This is the same as OrangeToolStripMenuItem3_Click. Keep the two in step.
     ''' </summary>
-    Private Sub OrangeToolStripMenuItem1_Click(sender As Object, e As EventArgs)
+    Private Sub OrangeToolStripMenuItem1_Click(sender As Object, e As EventArgs) _
+        Handles OrangeToolStripMenuItem1.Click
         'Make the text orange 
         If RichTextBox1.SelectionLength = 0 Then
             RichTextBox1.SelectionLength = 0
@@ -24,7 +25,8 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub OrangeToolStripMenuItem3_Click(sender As Object, e As EventArgs)
+    Private Sub OrangeToolStripMenuItem3_Click(sender As Object, e As EventArgs) _
+        Handles OrangeToolStripMenuItem3.Click
         'Make the text orange 
         If RichTextBox1.SelectionLength = 0 Then
             RichTextBox1.SelectionLength = 0
@@ -38,7 +40,8 @@ Partial Public Class Form1
     End Sub
 
 
-    Private Sub OpenToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub OpenToolStripMenuItem_Click(sender As Object, e As EventArgs) _
+        Handles OpenToolStripMenuItem.Click, ToolStripButton1.Click
         Dim myStream As Stream = Nothing
         Dim openFileDialog1 As New OpenFileDialog()
         'Chose initial directory
@@ -83,7 +86,8 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub SaveToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub SaveToolStripMenuItem_Click(sender As Object, e As EventArgs) _
+        Handles SaveToolStripMenuItem.Click, ToolStripButton2.Click
         ' Creates a SaveFileDialog to request a path and filename to save to.
         Dim myStream As Stream
         'Initialize a new save locator
@@ -124,7 +128,7 @@ Partial Public Class Form1
     ''' checked together, and ToolStripButton3 and the left-to-right item are cleared, so only one
     ''' direction shows as active.
     ''' </summary>
-    Private Sub MakeTheTextRighttoleftToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles MakeTheTextRighttoleftToolStripMenuItem.Click
+    Private Sub MakeTheTextRighttoleftToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles MakeTheTextRighttoleftToolStripMenuItem.Click, ToolStripButton4.Click
         ToolStripButton4.CheckState = CheckState.Checked
         MakeTheTextRighttoleftToolStripMenuItem.CheckState = CheckState.Checked
         RichTextBox1.RightToLeft = RightToLeft.Yes
@@ -132,7 +136,7 @@ Partial Public Class Form1
         MakeTheTextLefttorightToolStripMenuItem.CheckState = CheckState.Unchecked
     End Sub
 
-    Private Sub MakeTheTextLefttorightToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles MakeTheTextLefttorightToolStripMenuItem.Click
+    Private Sub MakeTheTextLefttorightToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles MakeTheTextLefttorightToolStripMenuItem.Click, ToolStripButton3.Click
         ToolStripButton4.CheckState = CheckState.Unchecked
         MakeTheTextRighttoleftToolStripMenuItem.CheckState = CheckState.Unchecked
         RichTextBox1.RightToLeft = RightToLeft.No
@@ -141,7 +145,8 @@ Partial Public Class Form1
         ToolStripButton3.CheckState = CheckState.Checked
     End Sub
 
-    Private Sub SearchTextInTheDocumentToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub SearchTextInTheDocumentToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) _
+        Handles SearchTextInTheDocumentToolStripMenuItem.Click, ToolStripButton5.Click
         ' Show is modeless, so the document stays editable while the search dialog is open.
         Dialog1.Show()
     End Sub
@@ -163,7 +168,8 @@ Partial Public Class Form1
     ''' <summary>
     ''' This only flips ToolStripButton6. Nothing changes in the text until the next Enter.
     ''' </summary>
-    Private Sub BulletlistTheTextWhenPressingEnterToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub BulletlistTheTextWhenPressingEnterToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) _
+        Handles BulletlistTheTextWhenPressingEnterToolStripMenuItem.Click, ToolStripButton6.Click
         If ToolStripButton6.CheckState = CheckState.Checked Then
             ToolStripButton6.CheckState = CheckState.Unchecked
         Else
@@ -171,20 +177,24 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub CutTheSelectedTextToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub CutTheSelectedTextToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) _
+        Handles CutTheSelectedTextToolStripMenuItem.Click, ToolStripButton7.Click
         RichTextBox1.Cut()
     End Sub
 
-    Private Sub CopyTheSelectedTextToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub CopyTheSelectedTextToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) _
+        Handles CopyTheSelectedTextToolStripMenuItem.Click, ToolStripButton8.Click
         RichTextBox1.Copy()
     End Sub
 
-    Private Sub PasteTextToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub PasteTextToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) _
+        Handles PasteTextToolStripMenuItem.Click, ToolStripButton9.Click
         RichTextBox1.Paste()
     End Sub
 
 
-    Private Sub ToolStripButton12_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub ToolStripButton12_Click(sender As System.Object, e As System.EventArgs) _
+        Handles ToolStripButton12.Click
         With RichTextBox1
             ' With Option Strict off, the masked FontStyle becomes a Boolean. Any nonzero result
             ' means the style is set.
@@ -212,7 +222,8 @@ Partial Public Class Form1
     ''' This is the same as ToolStripButton12_Click. Change both together so the two entry points
     ''' behave alike.
     ''' </summary>
-    Private Sub BoldTextToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub BoldTextToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) _
+        Handles BoldTextToolStripMenuItem.Click
 
         With RichTextBox1
             If .SelectionFont.Style And FontStyle.Bold Then
@@ -228,7 +239,8 @@ Partial Public Class Form1
         End With
     End Sub
 
-    Private Sub ItalicTextToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub ItalicTextToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) _
+        Handles ItalicTextToolStripMenuItem.Click
         'Make the text IrteMILks
         With RichTextBox1
             If .SelectionFont.Style And FontStyle.Italic Then
@@ -249,7 +261,8 @@ Partial Public Class Form1
     ''' <summary>
     ''' This is the same as ItalicTextToolStripMenuItem_Click. Keep the two in step.
     ''' </summary>
-    Private Sub ToolStripButton13_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub ToolStripButton13_Click(sender As System.Object, e As System.EventArgs) _
+        Handles ToolStripButton13.Click
         'Make the text IrteMILks
         With RichTextBox1
             If .SelectionFont.Style And FontStyle.Italic Then
@@ -268,7 +281,8 @@ Partial Public Class Form1
 
 
 
-    Private Sub ToolStripButton14_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub ToolStripButton14_Click(sender As System.Object, e As System.EventArgs) _
+        Handles ToolStripButton14.Click
         'Underlines, with a different method!
         If RichTextBox1.SelectionFont.Style And FontStyle.Underline Then
             RichTextBox1.SelectionFont = New Font(RichTextBox1.SelectionFont, RichTextBox1.SelectionFont.Style And Not FontStyle.Underline)
@@ -286,7 +300,8 @@ Partial Public Class Form1
     ''' <summary>
     ''' This is the same as ToolStripButton14_Click. Keep the two in step.
     ''' </summary>
-    Private Sub UnderLineTextToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub UnderLineTextToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) _
+        Handles UnderLineTextToolStripMenuItem.Click
         'Underlines, with a different method!
         If RichTextBox1.SelectionFont.Style And FontStyle.Underline Then
             RichTextBox1.SelectionFont = New Font(RichTextBox1.SelectionFont, RichTextBox1.SelectionFont.Style And Not FontStyle.Underline)
@@ -301,7 +316,8 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub StrikeoutTextToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub StrikeoutTextToolStripMenuItem_Click(sender As Object, e As EventArgs) _
+        Handles StrikeoutTextToolStripMenuItem.Click, ToolStripButton15.Click
         With RichTextBox1
             If .SelectionFont.Style And FontStyle.Strikeout Then
                 .SelectionFont = New Font(.SelectionFont, .SelectionFont.Style And Not FontStyle.Strikeout)
@@ -318,5 +334,111 @@ Partial Public Class Form1
         End With
     End Sub
 
+
+    ''' <summary>
+    ''' Every text colour but Orange and Other..., from the menu and the toolbar. The caption is the
+    ''' colour's name.
+    ''' </summary>
+    Private Sub BlackToolStripMenuItem_Click(sender As Object, e As EventArgs) _
+        Handles BlackToolStripMenuItem.Click, ToolStripMenuItem11.Click, WhiteToolStripMenuItem.Click, ToolStripMenuItem12.Click,
+        YellowToolStripMenuItem.Click, ToolStripMenuItem13.Click, GreenToolStripMenuItem.Click, ToolStripMenuItem14.Click,
+        PurpleToolStripMenuItem.Click, ToolStripMenuItem15.Click, BlueToolStripMenuItem.Click, ToolStripMenuItem16.Click,
+        RedToolStripMenuItem.Click, ToolStripMenuItem17.Click, PinkToolStripMenuItem.Click, ToolStripMenuItem18.Click,
+        CyanToolStripMenuItem.Click, ToolStripMenuItem19.Click, MagentaToolStripMenuItem1.Click, MagentaToolStripMenuItem3.Click
+        RichTextBox1.SelectionColor = Color.FromName(sender.Text)
+        RichTextBox1.Focus()
+    End Sub
+
+    Private Sub OtherToolStripMenuItem_Click(sender As Object, e As EventArgs) _
+        Handles OtherToolStripMenuItem.Click, ToolStripMenuItem20.Click
+        If ColorDialog1.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
+            RichTextBox1.SelectionColor = ColorDialog1.Color
+        End If
+        RichTextBox1.Focus()
+    End Sub
+
+    ''' <summary>
+    ''' Every highlight colour but Other..., from the menu and the toolbar, named by its caption.
+    ''' </summary>
+    Private Sub ToolStripMenuItem21_Click(sender As Object, e As EventArgs) _
+        Handles ToolStripMenuItem21.Click, ToolStripMenuItem1.Click, ToolStripMenuItem22.Click, ToolStripMenuItem2.Click,
+        ToolStripMenuItem23.Click, ToolStripMenuItem3.Click, ToolStripMenuItem24.Click, ToolStripMenuItem4.Click,
+        ToolStripMenuItem25.Click, ToolStripMenuItem5.Click, ToolStripMenuItem26.Click, ToolStripMenuItem6.Click,
+        ToolStripMenuItem27.Click, ToolStripMenuItem7.Click, ToolStripMenuItem28.Click, ToolStripMenuItem8.Click,
+        ToolStripMenuItem29.Click, ToolStripMenuItem9.Click, OrangeToolStripMenuItem.Click, OrangeToolStripMenuItem2.Click,
+        MagentaToolStripMenuItem.Click, MagentaToolStripMenuItem2.Click
+        RichTextBox1.SelectionBackColor = Color.FromName(sender.Text)
+        RichTextBox1.Focus()
+    End Sub
+
+    Private Sub ToolStripMenuItem30_Click(sender As Object, e As EventArgs) _
+        Handles ToolStripMenuItem30.Click, ToolStripMenuItem10.Click
+        If ColorDialog2.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
+            RichTextBox1.SelectionBackColor = ColorDialog2.Color
+        End If
+        RichTextBox1.Focus()
+    End Sub
+
+    ''' <summary>
+    ''' Every font but Some else..., from the menu and the toolbar. The size and style stay.
+    ''' </summary>
+    Private Sub ArialToolStripMenuItem_Click(sender As Object, e As EventArgs) _
+        Handles ArialToolStripMenuItem.Click, ToolStripMenuItem31.Click, TimesNewRomanToolStripMenuItem.Click, ToolStripMenuItem32.Click,
+        CalibriToolStripMenuItem.Click, ToolStripMenuItem33.Click, SegoeToolStripMenuItem.Click, ToolStripMenuItem34.Click,
+        MicrosoftSanSerifToolStripMenuItem.Click, ToolStripMenuItem35.Click
+        Dim family As String = sender.Text
+        ' The caption Segoe stands for the family Segoe UI.
+        If family = "Segoe" Then family = "Segoe UI"
+        With RichTextBox1
+            .SelectionFont = New Font(family, .SelectionFont.Size, .SelectionFont.Style)
+            .Focus()
+        End With
+    End Sub
+
+    Private Sub SomeElseToolStripMenuItem_Click(sender As Object, e As EventArgs) _
+        Handles SomeElseToolStripMenuItem.Click, ToolStripMenuItem36.Click
+        FontDialog1.Font = RichTextBox1.SelectionFont
+        If FontDialog1.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
+            RichTextBox1.SelectionFont = FontDialog1.Font
+        End If
+        RichTextBox1.Focus()
+    End Sub
+
+    Private Sub AddImageToolStripMenuItem_Click(sender As Object, e As EventArgs) _
+        Handles AddImageToolStripMenuItem.Click, ToolStripButton17.Click
+        Dim openFileDialog1 As New OpenFileDialog()
+        openFileDialog1.Filter = "Images (*.bmp;*.gif;*.jpg;*.jpeg;*.png)|*.bmp;*.gif;*.jpg;*.jpeg;*.png"
+        If openFileDialog1.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
+            ' The picture goes in at the caret through the clipboard, as a pasted picture does.
+            Clipboard.SetImage(Image.FromFile(openFileDialog1.FileName))
+            RichTextBox1.Paste()
+        End If
+    End Sub
+
+    Private Sub AddDateAndTimeToolStripMenuItem_Click(sender As Object, e As EventArgs) _
+        Handles AddDateAndTimeToolStripMenuItem.Click, ToolStripButton18.Click
+        RichTextBox1.SelectedText = DateTime.Now.ToString()
+        RichTextBox1.Focus()
+    End Sub
+
+    Private Sub HowCanIPrintMyDocumentToolStripMenuItem_Click(sender As Object, e As EventArgs) _
+        Handles HowCanIPrintMyDocumentToolStripMenuItem.Click
+        MessageBox.Show("Bell Write has no print command. Save your document as a .rtf file and print it from a word processor.", sender.Text)
+    End Sub
+
+    Private Sub WhatIsItABldFileToolStripMenuItem_Click(sender As Object, e As EventArgs) _
+        Handles WhatIsItABldFileToolStripMenuItem.Click
+        MessageBox.Show("A .bwd file is a Bell Write Document. It holds the same rich text as an .rtf file.", sender.Text)
+    End Sub
+
+    Private Sub WhyDidMyImageQuilityReducedWhenMinimisingItToolStripMenuItem_Click(sender As Object, e As EventArgs) _
+        Handles WhyDidMyImageQuilityReducedWhenMinimisingItToolStripMenuItem.Click
+        MessageBox.Show("A picture made smaller loses pixels, and enlarging it again cannot bring them back. Insert the picture again at full size.", sender.Text)
+    End Sub
+
+    Private Sub AboutBellWriteToolStripMenuItem_Click(sender As Object, e As EventArgs) _
+        Handles AboutBellWriteToolStripMenuItem.Click
+        MessageBox.Show("Bell Write, a small rich-text word processor.", sender.Text)
+    End Sub
 
 End Class
