@@ -22,8 +22,10 @@ Module Ui
                                      End Try
                                  End Sub)
         thread.SetApartmentState(ApartmentState.STA)
+        ' A window that no test answers would wait for ever: the test fails instead.
+        thread.IsBackground = True
         thread.Start()
-        thread.Join()
+        If Not thread.Join(60000) Then Throw New TimeoutException("A window was left waiting for an answer.")
         If failure IsNot Nothing Then ExceptionDispatchInfo.Capture(failure).Throw()
     End Sub
 
