@@ -128,25 +128,16 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
-    Sub OrangeFromTheMenuAndTheToolbarColoursTheSelection()
+    Sub ColoursAndHighlightsFromTheMenuAndTheToolbar()
         Ui.Run(Sub()
                    Dim main = Ui.Main(), box = main.RichTextBox1
-                   box.Text = "orange"
+                   box.Text = "coloured"
                    box.SelectAll()
                    main.OrangeToolStripMenuItem1.PerformClick()
                    Assert.Equal(Color.Orange.ToArgb(), box.SelectionColor.ToArgb())
                    box.SelectionColor = Color.Black
                    main.OrangeToolStripMenuItem3.PerformClick()
                    Assert.Equal(Color.Orange.ToArgb(), box.SelectionColor.ToArgb())
-               End Sub)
-    End Sub
-
-    <Fact>
-    Sub NamedColoursAndHighlightsFromTheMenuAndTheToolbar()
-        Ui.Run(Sub()
-                   Dim main = Ui.Main(), box = main.RichTextBox1
-                   box.Text = "coloured"
-                   box.SelectAll()
                    main.BlueToolStripMenuItem.PerformClick()
                    Assert.Equal(Color.Blue.ToArgb(), box.SelectionColor.ToArgb())
                    main.ToolStripMenuItem14.PerformClick()
