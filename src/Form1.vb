@@ -265,6 +265,7 @@ Partial Public Class Form1
         Me.ToolStripButton18.Text = "Date"
 
         Me.RichTextBox1.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.RichTextBox1.HideSelection = False
         Me.ClientSize = New System.Drawing.Size(1050, 500)
         Me.Controls.Add(Me.RichTextBox1)
         Me.Controls.Add(Me.ToolStrip1)
