@@ -234,7 +234,7 @@ Public Class Form1Tests
                    Dim caption As String = Nothing, message As String = Nothing
                    Ui.Answer(Sub(box)
                                  caption = box.Text
-                                 message = box.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(box)
+                                 message = Ui.Message(box)
                                  box.Close()
                              End Sub)
                    main.WhatIsItABldFileToolStripMenuItem.PerformClick()

@@ -49,7 +49,7 @@ Public Class StartAndSearchTests
                    search.TextBox1.Text = "absent"
                    Dim report As String = Nothing
                    Ui.Answer(Sub(box)
-                                 report = box.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(box)
+                                 report = Ui.Message(box)
                                  box.Close()
                              End Sub)
                    search.Find_Button.PerformClick()

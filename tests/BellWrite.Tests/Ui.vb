@@ -63,6 +63,11 @@ Module Ui
         All(dialog).OfType(Of Button)().First(Function(b) captions.Contains(b.Text)).PerformClick()
     End Sub
 
+    ''' <summary>The text of a message box: Mono's draws it and keeps it in a private field.</summary>
+    Function Message(box As Form) As String
+        Return box.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(box)
+    End Function
+
     ''' <summary>Every control inside a window, depth first.</summary>
     Function All(parent As Control) As IEnumerable(Of Control)
         Return parent.Controls.Cast(Of Control)().SelectMany(Function(c) {c}.Concat(All(c)))
