@@ -195,6 +195,8 @@ Partial Public Class Form1
 
     Private Sub ToolStripButton12_Click(sender As System.Object, e As System.EventArgs) _
         Handles ToolStripButton12.Click
+        ' A selection of mixed fonts has no SelectionFont, so there is no one style to toggle.
+        If RichTextBox1.SelectionFont Is Nothing Then Exit Sub
         With RichTextBox1
             ' With Option Strict off, the masked FontStyle becomes a Boolean. Any nonzero result
             ' means the style is set.
@@ -225,6 +227,7 @@ Partial Public Class Form1
     Private Sub BoldTextToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) _
         Handles BoldTextToolStripMenuItem.Click
 
+        If RichTextBox1.SelectionFont Is Nothing Then Exit Sub
         With RichTextBox1
             If .SelectionFont.Style And FontStyle.Bold Then
                 .SelectionFont = New Font(.SelectionFont, .SelectionFont.Style And Not FontStyle.Bold)
@@ -241,6 +244,7 @@ Partial Public Class Form1
 
     Private Sub ItalicTextToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) _
         Handles ItalicTextToolStripMenuItem.Click
+        If RichTextBox1.SelectionFont Is Nothing Then Exit Sub
         'Make the text IrteMILks
         With RichTextBox1
             If .SelectionFont.Style And FontStyle.Italic Then
@@ -263,6 +267,7 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub ToolStripButton13_Click(sender As System.Object, e As System.EventArgs) _
         Handles ToolStripButton13.Click
+        If RichTextBox1.SelectionFont Is Nothing Then Exit Sub
         'Make the text IrteMILks
         With RichTextBox1
             If .SelectionFont.Style And FontStyle.Italic Then
@@ -283,6 +288,7 @@ Partial Public Class Form1
 
     Private Sub ToolStripButton14_Click(sender As System.Object, e As System.EventArgs) _
         Handles ToolStripButton14.Click
+        If RichTextBox1.SelectionFont Is Nothing Then Exit Sub
         'Underlines, with a different method!
         If RichTextBox1.SelectionFont.Style And FontStyle.Underline Then
             RichTextBox1.SelectionFont = New Font(RichTextBox1.SelectionFont, RichTextBox1.SelectionFont.Style And Not FontStyle.Underline)
@@ -302,6 +308,7 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub UnderLineTextToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) _
         Handles UnderLineTextToolStripMenuItem.Click
+        If RichTextBox1.SelectionFont Is Nothing Then Exit Sub
         'Underlines, with a different method!
         If RichTextBox1.SelectionFont.Style And FontStyle.Underline Then
             RichTextBox1.SelectionFont = New Font(RichTextBox1.SelectionFont, RichTextBox1.SelectionFont.Style And Not FontStyle.Underline)
@@ -318,6 +325,7 @@ Partial Public Class Form1
 
     Private Sub StrikeoutTextToolStripMenuItem_Click(sender As Object, e As EventArgs) _
         Handles StrikeoutTextToolStripMenuItem.Click, ToolStripButton15.Click
+        If RichTextBox1.SelectionFont Is Nothing Then Exit Sub
         With RichTextBox1
             If .SelectionFont.Style And FontStyle.Strikeout Then
                 .SelectionFont = New Font(.SelectionFont, .SelectionFont.Style And Not FontStyle.Strikeout)
@@ -386,6 +394,7 @@ Partial Public Class Form1
         Handles ArialToolStripMenuItem.Click, ToolStripMenuItem31.Click, TimesNewRomanToolStripMenuItem.Click, ToolStripMenuItem32.Click,
         CalibriToolStripMenuItem.Click, ToolStripMenuItem33.Click, SegoeToolStripMenuItem.Click, ToolStripMenuItem34.Click,
         MicrosoftSanSerifToolStripMenuItem.Click, ToolStripMenuItem35.Click
+        If RichTextBox1.SelectionFont Is Nothing Then Exit Sub
         Dim family As String = sender.Text
         ' The caption Segoe stands for the family Segoe UI.
         If family = "Segoe" Then family = "Segoe UI"

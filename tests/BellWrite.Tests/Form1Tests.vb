@@ -124,6 +124,13 @@ Public Class Form1Tests
                    check(True)
                    item.PerformClick()
                    check(False)
+                   ' A selection of mixed fonts has no SelectionFont: the style stays as it is.
+                   box.Select(0, 3)
+                   box.SelectionFont = New Font(box.SelectionFont, style)
+                   box.Select(0, box.TextLength)
+                   item.PerformClick()
+                   button.PerformClick()
+                   Assert.Null(box.SelectionFont)
                End Sub)
     End Sub
 
@@ -188,6 +195,11 @@ Public Class Form1Tests
                    Assert.Equal({"Segoe UI", "14", "Italic"}, {box.SelectionFont.OriginalFontName, box.SelectionFont.Size.ToString(), box.SelectionFont.Style.ToString()})
                    main.ToolStripMenuItem32.PerformClick()
                    Assert.Equal("Times New Roman", box.SelectionFont.OriginalFontName)
+                   box.Select(0, 3)
+                   main.ArialToolStripMenuItem.PerformClick()
+                   box.Select(0, box.TextLength)
+                   main.CalibriToolStripMenuItem.PerformClick()
+                   Assert.Null(box.SelectionFont)
                    Ui.Answer(Sub(dialog)
                                  Dim lists = Ui.All(dialog).OfType(Of ListBox)().ToList()
                                  lists(0).SelectedItem = "20"
