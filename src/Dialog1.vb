@@ -3,11 +3,12 @@ Public Class Dialog1
     Private Sub Find_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Find_Button.Click
         With Form1.RichTextBox1
             ' The search starts after the current selection, so the next click finds the next match.
-            Dim index As Integer = .Find(TextBox1.Text, .SelectionStart + .SelectionLength, RichTextBoxFinds.None)
+            ' Mono's Find misses a match that starts inside a partial one ("lo" in "hello"), so the text
+            ' is searched here, ignoring case as Find does.
+            Dim index As Integer = .Text.IndexOf(TextBox1.Text, .SelectionStart + .SelectionLength, StringComparison.CurrentCultureIgnoreCase)
             If index < 0 Then
                 MessageBox.Show("""" & TextBox1.Text & """ was not found.", Me.Text)
             Else
-                ' Mono's Find returns the index without moving the selection, so the match is selected here.
                 .Select(index, TextBox1.Text.Length)
             End If
         End With

@@ -36,6 +36,10 @@ Public Class StartAndSearchTests
                    Assert.Equal({4, 4}, {main.RichTextBox1.SelectionStart, main.RichTextBox1.SelectionLength})
                    search.Find_Button.PerformClick()
                    Assert.Equal({14, 4}, {main.RichTextBox1.SelectionStart, main.RichTextBox1.SelectionLength})
+                   main.RichTextBox1.Text = "hello"
+                   search.TextBox1.Text = "LO"
+                   search.Find_Button.PerformClick()
+                   Assert.Equal({3, 2}, {main.RichTextBox1.SelectionStart, main.RichTextBox1.SelectionLength})
                End Sub)
     End Sub
 
