@@ -1,427 +1,453 @@
-<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Imports System
+Imports System.Drawing
+Imports System.Drawing.Font
+Imports System.Windows
+Imports System.IO 'Comes with open file also for minor errors
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
-    'Form overrides dispose to clean up the component list.
-    <System.Diagnostics.DebuggerNonUserCode()> _
-    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
-        ' Try/Finally makes sure the base form still releases its window handle and child controls
-        ' even if disposing the component list throws.
-        Try
-            ' disposing is False when this runs from the finalizer, and managed objects must not
-            ' be touched then. components may be Nothing, so it is checked before use.
-            If disposing AndAlso components IsNot Nothing Then
-                components.Dispose()
+    ''' <summary>
+    ''' This is the same as OrangeToolStripMenuItem3_Click. Keep the two in step.
+    ''' </summary>
+    Private Sub OrangeToolStripMenuItem1_Click(sender As Object, e As EventArgs) _
+        Handles OrangeToolStripMenuItem1.Click
+        'Make the text orange 
+        If RichTextBox1.SelectionLength = 0 Then
+            RichTextBox1.SelectionLength = 0
+            ' With nothing selected, the colour applies to text typed next at the caret.
+            RichTextBox1.SelectionColor = System.Drawing.Color.Orange
+            ' Focus goes back to the text box after the menu click, so typing continues in orange.
+            RichTextBox1.Focus()
+            RichTextBox1.SelectionColor = System.Drawing.Color.Orange
+        Else
+
+            RichTextBox1.SelectionColor = System.Drawing.Color.Orange
+        End If
+    End Sub
+
+    Private Sub OrangeToolStripMenuItem3_Click(sender As Object, e As EventArgs) _
+        Handles OrangeToolStripMenuItem3.Click
+        'Make the text orange 
+        If RichTextBox1.SelectionLength = 0 Then
+            RichTextBox1.SelectionLength = 0
+            RichTextBox1.SelectionColor = System.Drawing.Color.Orange
+            RichTextBox1.Focus()
+            RichTextBox1.SelectionColor = System.Drawing.Color.Orange
+        Else
+
+            RichTextBox1.SelectionColor = System.Drawing.Color.Orange
+        End If
+    End Sub
+
+
+    Private Sub OpenToolStripMenuItem_Click(sender As Object, e As EventArgs) _
+        Handles OpenToolStripMenuItem.Click, ToolStripButton1.Click
+        Dim myStream As Stream = Nothing
+        Dim openFileDialog1 As New OpenFileDialog()
+        'Chose initial directory
+        'Make a filter
+        openFileDialog1.InitialDirectory = "c:\"
+        openFileDialog1.Filter = "Bell Write Document (*.bwd)|*.bwd|Rich Text Files (*.rtf)|*.rtf|Text File (*.txt)|*.txt"
+        ' Index 2 makes Rich Text Files the filter selected when the dialog first appears.
+        openFileDialog1.FilterIndex = 2
+        openFileDialog1.RestoreDirectory = True
+        'What happens if the dialog is opened..
+        If openFileDialog1.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
+            Try
+                ' The content is read by file name, not through this stream. The stream only has
+                ' to open, and the Finally closes it whether or not reading succeeds.
+                myStream = openFileDialog1.OpenFile()
+                If (myStream IsNot Nothing) Then
+                    ' FilterIndex is 1-based and, after the dialog closes, holds the user's
+                    ' choice. Index 3 is the Text File entry only because of the order in the
+                    ' Filter string. The save handler relies on the same order.
+                    If openFileDialog1.FilterIndex = 3 Then
+                        '(A) If the selected filter index is 3 (from text), then read to rich text box.
+                        'Otherwise (surely RTF), load as rich text
+                        RichTextBox1.Text = System.IO.File.ReadAllText(openFileDialog1.FileName)
+                    Else
+                        ' The .bwd and .rtf filters both load as RTF, because saving writes the
+                        ' Rtf property for both. If the file is not valid RTF, setting Rtf throws
+                        ' an ArgumentException, and the Catch below reports it.
+                        RichTextBox1.Rtf = System.IO.File.ReadAllText(openFileDialog1.FileName)
+                    End If
+                End If
+            Catch ex As Exception
+                'Error..
+                MessageBox.Show("Cannot read file from disk. Original error: " & ex.Message)
+            Finally
+                'So the file won't cause problem any more
+                ' Check this again, since we need to make sure we didn't throw an exception on open.
+                If (myStream IsNot Nothing) Then
+                    ' This runs after a failed read too, so the file is released either way.
+                    myStream.Close()
+                End If
+            End Try
+        End If
+    End Sub
+
+    Private Sub SaveToolStripMenuItem_Click(sender As Object, e As EventArgs) _
+        Handles SaveToolStripMenuItem.Click, ToolStripButton2.Click
+        ' Creates a SaveFileDialog to request a path and filename to save to.
+        Dim myStream As Stream
+        'Initialize a new save locator
+        Dim saveFileDialog1 As New SaveFileDialog()
+        'Filters...
+        saveFileDialog1.Filter = "Bell Write Document (*.bwd)|*.bwd|Rich Text Files (*.rtf)|*.rtf|Text File (*.txt)|*.txt"
+        'FilterIndex property represents the index of the filter currently selected in the file dialog box. 
+        saveFileDialog1.FilterIndex = 1 'This sets the filter index so when saving a file already opened, it will be the default selection
+        'Property to save to the last directory the user was using
+        saveFileDialog1.RestoreDirectory = True
+        'Action to take when the save is completed
+        If saveFileDialog1.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
+            'This makes sure a file name is selected, else it will give an error
+            myStream = saveFileDialog1.OpenFile()
+            'Dialog result is OK if a file name is chosen and Cancel Otherwise..
+            If (myStream IsNot Nothing) Then
+                ' The stream must be closed before WriteAllText opens the same path again.
+                ' OpenFile has already created the file, so it exists and is empty at this point.
+                myStream.Close()
+                'Save as RichText or As Text File//Mind the indexing
+                If saveFileDialog1.FilterIndex = 3 Then
+                    ' Filter 3 writes only the plain characters, so all formatting, colour and
+                    ' bullets are lost.
+                    System.IO.File.WriteAllText(saveFileDialog1.FileName, RichTextBox1.Text)
+                Else
+                    ' Filter 1 (.bwd) and filter 2 (.rtf) both write RTF markup, so a .bwd file
+                    ' holds exactly what an .rtf file would.
+                    System.IO.File.WriteAllText(saveFileDialog1.FileName, RichTextBox1.Rtf)
+                End If
+                Dim info As New System.IO.FileInfo(saveFileDialog1.FileName)
+
             End If
-        Finally
-            ' The base call must run on both paths, or the form's own resources are never
-            ' released.
-            MyBase.Dispose(disposing)
-        End Try
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' The direction applies to the whole box. ToolStripButton4 and the right-to-left item are
+    ''' checked together, and ToolStripButton3 and the left-to-right item are cleared, so only one
+    ''' direction shows as active.
+    ''' </summary>
+    Private Sub MakeTheTextRighttoleftToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles MakeTheTextRighttoleftToolStripMenuItem.Click, ToolStripButton4.Click
+        ToolStripButton4.CheckState = CheckState.Checked
+        MakeTheTextRighttoleftToolStripMenuItem.CheckState = CheckState.Checked
+        RichTextBox1.RightToLeft = RightToLeft.Yes
+        ToolStripButton3.CheckState = CheckState.Unchecked
+        MakeTheTextLefttorightToolStripMenuItem.CheckState = CheckState.Unchecked
+    End Sub
+
+    Private Sub MakeTheTextLefttorightToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles MakeTheTextLefttorightToolStripMenuItem.Click, ToolStripButton3.Click
+        ToolStripButton4.CheckState = CheckState.Unchecked
+        MakeTheTextRighttoleftToolStripMenuItem.CheckState = CheckState.Unchecked
+        RichTextBox1.RightToLeft = RightToLeft.No
+        ToolStripButton3.CheckState = CheckState.Checked
+        MakeTheTextLefttorightToolStripMenuItem.CheckState = CheckState.Checked
+        ToolStripButton3.CheckState = CheckState.Checked
+    End Sub
+
+    Private Sub SearchTextInTheDocumentToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) _
+        Handles SearchTextInTheDocumentToolStripMenuItem.Click, ToolStripButton5.Click
+        ' Show is modeless, so the document stays editable while the search dialog is open.
+        Dialog1.Show()
+    End Sub
+
+    Private Sub RichTextBox1_KeyPress(sender As System.Object, e As System.Windows.Forms.KeyPressEventArgs) Handles RichTextBox1.KeyPress
+        ' Character 13 is the carriage return that Enter sends. KeyPress runs before the line
+        ' break is inserted, so the bullet setting goes on the paragraph that holds the caret.
+        If Asc(e.KeyChar) = 13 Then
+            ' The checked state of ToolStripButton6 is read on every Enter. It is the only flag
+            ' that decides bullets.
+            If ToolStripButton6.CheckState = CheckState.Checked Then
+                RichTextBox1.SelectionBullet = True
+            Else
+                RichTextBox1.SelectionBullet = False
+            End If
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' This only flips ToolStripButton6. Nothing changes in the text until the next Enter.
+    ''' </summary>
+    Private Sub BulletlistTheTextWhenPressingEnterToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) _
+        Handles BulletlistTheTextWhenPressingEnterToolStripMenuItem.Click, ToolStripButton6.Click
+        If ToolStripButton6.CheckState = CheckState.Checked Then
+            ToolStripButton6.CheckState = CheckState.Unchecked
+        Else
+            ToolStripButton6.CheckState = CheckState.Checked
+        End If
+    End Sub
+
+    Private Sub CutTheSelectedTextToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) _
+        Handles CutTheSelectedTextToolStripMenuItem.Click, ToolStripButton7.Click
+        RichTextBox1.Cut()
+    End Sub
+
+    Private Sub CopyTheSelectedTextToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) _
+        Handles CopyTheSelectedTextToolStripMenuItem.Click, ToolStripButton8.Click
+        RichTextBox1.Copy()
+    End Sub
+
+    Private Sub PasteTextToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) _
+        Handles PasteTextToolStripMenuItem.Click, ToolStripButton9.Click
+        RichTextBox1.Paste()
     End Sub
 
 
-    'Required by the Windows Form Designer
-    Private components As System.ComponentModel.IContainer
-
-    'NOTE: The following procedure is required by the Windows Form Designer
-    'It can be modified using the Windows Form Designer.
-    'Do not modify it using the code editor.
-    <System.Diagnostics.DebuggerStepThrough()> _
-    Private Sub InitializeComponent()
-        Me.MenuStrip2 = New System.Windows.Forms.MenuStrip()
-        Me.FileToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.OpenToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.SaveToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.TextBasicsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.MakeTheTextRighttoleftToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.MakeTheTextLefttorightToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.SearchTextInTheDocumentToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.BulletlistTheTextWhenPressingEnterToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.CutTheSelectedTextToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.CopyTheSelectedTextToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.PasteTextToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.TextStyleToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.TextHighlightToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripMenuItem21 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripMenuItem22 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripMenuItem23 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripMenuItem24 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripMenuItem25 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripMenuItem26 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripMenuItem27 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripMenuItem28 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripMenuItem29 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.OrangeToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.MagentaToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripMenuItem30 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.TextColorToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.BlackToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.WhiteToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.YellowToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.GreenToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.PurpleToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.BlueToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.RedToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.PinkToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.CyanToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.OrangeToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.MagentaToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.OtherToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.BoldTextToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ItalicTextToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.UnderLineTextToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.StrikeoutTextToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.SelectTextFontToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripMenuItem31 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripMenuItem32 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripMenuItem33 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripMenuItem34 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripMenuItem35 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripMenuItem36 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.WriteToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.AddImageToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.AddDateAndTimeToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.HelpToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.HowCanIPrintMyDocumentToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.WhatIsItABldFileToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.WhyDidMyImageQuilityReducedWhenMinimisingItToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.AboutBellWriteToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStrip1 = New System.Windows.Forms.ToolStrip()
-        Me.ToolStripButton1 = New System.Windows.Forms.ToolStripButton()
-        Me.ToolStripButton2 = New System.Windows.Forms.ToolStripButton()
-        Me.ToolStripButton3 = New System.Windows.Forms.ToolStripButton()
-        Me.ToolStripButton4 = New System.Windows.Forms.ToolStripButton()
-        Me.ToolStripButton5 = New System.Windows.Forms.ToolStripButton()
-        Me.ToolStripButton6 = New System.Windows.Forms.ToolStripButton()
-        Me.ToolStripButton7 = New System.Windows.Forms.ToolStripButton()
-        Me.ToolStripButton8 = New System.Windows.Forms.ToolStripButton()
-        Me.ToolStripButton9 = New System.Windows.Forms.ToolStripButton()
-        Me.ToolStripButton12 = New System.Windows.Forms.ToolStripButton()
-        Me.ToolStripButton13 = New System.Windows.Forms.ToolStripButton()
-        Me.ToolStripButton14 = New System.Windows.Forms.ToolStripButton()
-        Me.ToolStripButton15 = New System.Windows.Forms.ToolStripButton()
-        Me.ToolStripSplitButton1 = New System.Windows.Forms.ToolStripSplitButton()
-        Me.ToolStripMenuItem11 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripMenuItem12 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripMenuItem13 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripMenuItem14 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripMenuItem15 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripMenuItem16 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripMenuItem17 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripMenuItem18 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripMenuItem19 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.OrangeToolStripMenuItem3 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.MagentaToolStripMenuItem3 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripMenuItem20 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripSplitButton2 = New System.Windows.Forms.ToolStripSplitButton()
-        Me.ArialToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.TimesNewRomanToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.CalibriToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.SegoeToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.MicrosoftSanSerifToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.SomeElseToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripSplitButton3 = New System.Windows.Forms.ToolStripSplitButton()
-        Me.ToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripMenuItem2 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripMenuItem3 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripMenuItem4 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripMenuItem5 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripMenuItem6 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripMenuItem7 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripMenuItem8 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripMenuItem9 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.OrangeToolStripMenuItem2 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.MagentaToolStripMenuItem2 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripMenuItem10 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripButton17 = New System.Windows.Forms.ToolStripButton()
-        Me.ToolStripButton18 = New System.Windows.Forms.ToolStripButton()
-        Me.RichTextBox1 = New System.Windows.Forms.RichTextBox()
-        Me.ColorDialog1 = New System.Windows.Forms.ColorDialog()
-        Me.ColorDialog2 = New System.Windows.Forms.ColorDialog()
-        Me.FontDialog1 = New System.Windows.Forms.FontDialog()
-        Me.MenuStrip2.SuspendLayout()
-        Me.ToolStrip1.SuspendLayout()
-        Me.SuspendLayout()
-        Me.MenuStrip2.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.FileToolStripMenuItem, Me.TextBasicsToolStripMenuItem, Me.TextStyleToolStripMenuItem, Me.WriteToolStripMenuItem, Me.HelpToolStripMenuItem})
-        Me.FileToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.OpenToolStripMenuItem, Me.SaveToolStripMenuItem})
-        Me.FileToolStripMenuItem.Text = "File"
-        Me.OpenToolStripMenuItem.Text = "Open"
-        Me.SaveToolStripMenuItem.Text = "Save"
-        Me.TextBasicsToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.MakeTheTextRighttoleftToolStripMenuItem, Me.MakeTheTextLefttorightToolStripMenuItem, Me.SearchTextInTheDocumentToolStripMenuItem, Me.BulletlistTheTextWhenPressingEnterToolStripMenuItem, Me.CutTheSelectedTextToolStripMenuItem, Me.CopyTheSelectedTextToolStripMenuItem, Me.PasteTextToolStripMenuItem})
-        Me.TextBasicsToolStripMenuItem.Text = "Text basics"
-        Me.MakeTheTextRighttoleftToolStripMenuItem.Text = "Make the text right-to-left"
-        Me.MakeTheTextLefttorightToolStripMenuItem.Text = "Make the text left-to-right"
-        Me.MakeTheTextLefttorightToolStripMenuItem.CheckState = System.Windows.Forms.CheckState.Checked
-        Me.SearchTextInTheDocumentToolStripMenuItem.Text = "Search text in the document"
-        Me.BulletlistTheTextWhenPressingEnterToolStripMenuItem.Text = "Bullet-list the text when pressing Enter"
-        Me.CutTheSelectedTextToolStripMenuItem.Text = "Cut the selected text"
-        Me.CopyTheSelectedTextToolStripMenuItem.Text = "Copy the selected text"
-        Me.PasteTextToolStripMenuItem.Text = "Paste text"
-        Me.TextStyleToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.TextHighlightToolStripMenuItem, Me.TextColorToolStripMenuItem, Me.BoldTextToolStripMenuItem, Me.ItalicTextToolStripMenuItem, Me.UnderLineTextToolStripMenuItem, Me.StrikeoutTextToolStripMenuItem, Me.SelectTextFontToolStripMenuItem})
-        Me.TextStyleToolStripMenuItem.Text = "Text style"
-        Me.TextHighlightToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripMenuItem21, Me.ToolStripMenuItem22, Me.ToolStripMenuItem23, Me.ToolStripMenuItem24, Me.ToolStripMenuItem25, Me.ToolStripMenuItem26, Me.ToolStripMenuItem27, Me.ToolStripMenuItem28, Me.ToolStripMenuItem29, Me.OrangeToolStripMenuItem, Me.MagentaToolStripMenuItem, Me.ToolStripMenuItem30})
-        Me.TextHighlightToolStripMenuItem.Text = "Text highlight"
-        Me.ToolStripMenuItem21.Text = "Black"
-        Me.ToolStripMenuItem22.Text = "White"
-        Me.ToolStripMenuItem23.Text = "Yellow"
-        Me.ToolStripMenuItem24.Text = "Green"
-        Me.ToolStripMenuItem25.Text = "Purple"
-        Me.ToolStripMenuItem26.Text = "Blue"
-        Me.ToolStripMenuItem27.Text = "Red"
-        Me.ToolStripMenuItem28.Text = "Pink"
-        Me.ToolStripMenuItem29.Text = "Cyan"
-        Me.OrangeToolStripMenuItem.Text = "Orange"
-        Me.MagentaToolStripMenuItem.Text = "Magenta"
-        Me.ToolStripMenuItem30.Text = "Other..."
-        Me.TextColorToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.BlackToolStripMenuItem, Me.WhiteToolStripMenuItem, Me.YellowToolStripMenuItem, Me.GreenToolStripMenuItem, Me.PurpleToolStripMenuItem, Me.BlueToolStripMenuItem, Me.RedToolStripMenuItem, Me.PinkToolStripMenuItem, Me.CyanToolStripMenuItem, Me.OrangeToolStripMenuItem1, Me.MagentaToolStripMenuItem1, Me.OtherToolStripMenuItem})
-        Me.TextColorToolStripMenuItem.Text = "Text color"
-        Me.BlackToolStripMenuItem.Text = "Black"
-        Me.WhiteToolStripMenuItem.Text = "White"
-        Me.YellowToolStripMenuItem.Text = "Yellow"
-        Me.GreenToolStripMenuItem.Text = "Green"
-        Me.PurpleToolStripMenuItem.Text = "Purple"
-        Me.BlueToolStripMenuItem.Text = "Blue"
-        Me.RedToolStripMenuItem.Text = "Red"
-        Me.PinkToolStripMenuItem.Text = "Pink"
-        Me.CyanToolStripMenuItem.Text = "Cyan"
-        Me.OrangeToolStripMenuItem1.Text = "Orange"
-        Me.MagentaToolStripMenuItem1.Text = "Magenta"
-        Me.OtherToolStripMenuItem.Text = "Other..."
-        Me.BoldTextToolStripMenuItem.Text = "Bold text"
-        Me.ItalicTextToolStripMenuItem.Text = "Italic text"
-        Me.UnderLineTextToolStripMenuItem.Text = "Underline text"
-        Me.StrikeoutTextToolStripMenuItem.Text = "Strikeout text"
-        Me.SelectTextFontToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripMenuItem31, Me.ToolStripMenuItem32, Me.ToolStripMenuItem33, Me.ToolStripMenuItem34, Me.ToolStripMenuItem35, Me.ToolStripMenuItem36})
-        Me.SelectTextFontToolStripMenuItem.Text = "Select text font"
-        Me.ToolStripMenuItem31.Text = "Arial"
-        Me.ToolStripMenuItem32.Text = "Times New Roman"
-        Me.ToolStripMenuItem33.Text = "Calibri"
-        Me.ToolStripMenuItem34.Text = "Segoe"
-        Me.ToolStripMenuItem35.Text = "Microsoft Sans Serif"
-        Me.ToolStripMenuItem36.Text = "Some else..."
-        Me.WriteToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.AddImageToolStripMenuItem, Me.AddDateAndTimeToolStripMenuItem})
-        Me.WriteToolStripMenuItem.Text = "Write"
-        Me.AddImageToolStripMenuItem.Text = "Add image"
-        Me.AddDateAndTimeToolStripMenuItem.Text = "Add date and time"
-        Me.HelpToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.HowCanIPrintMyDocumentToolStripMenuItem, Me.WhatIsItABldFileToolStripMenuItem, Me.WhyDidMyImageQuilityReducedWhenMinimisingItToolStripMenuItem, Me.AboutBellWriteToolStripMenuItem})
-        Me.HelpToolStripMenuItem.Text = "Help"
-        Me.HowCanIPrintMyDocumentToolStripMenuItem.Text = "How can I print my document?"
-        Me.WhatIsItABldFileToolStripMenuItem.Text = "What is a .bwd file?"
-        Me.WhyDidMyImageQuilityReducedWhenMinimisingItToolStripMenuItem.Text = "Why did my image quality reduce when minimising it?"
-        Me.AboutBellWriteToolStripMenuItem.Text = "About Bell Write"
-        Me.ToolStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripButton1, Me.ToolStripButton2, Me.ToolStripButton3, Me.ToolStripButton4, Me.ToolStripButton5, Me.ToolStripButton6, Me.ToolStripButton7, Me.ToolStripButton8, Me.ToolStripButton9, Me.ToolStripButton12, Me.ToolStripButton13, Me.ToolStripButton14, Me.ToolStripButton15, Me.ToolStripSplitButton1, Me.ToolStripSplitButton2, Me.ToolStripSplitButton3, Me.ToolStripButton17, Me.ToolStripButton18})
-        Me.ToolStripButton1.Text = "Open"
-        Me.ToolStripButton2.Text = "Save"
-        Me.ToolStripButton3.Text = "Left to right"
-        Me.ToolStripButton3.CheckState = System.Windows.Forms.CheckState.Checked
-        Me.ToolStripButton4.Text = "Right to left"
-        Me.ToolStripButton5.Text = "Search"
-        Me.ToolStripButton6.Text = "Bullets"
-        Me.ToolStripButton7.Text = "Cut"
-        Me.ToolStripButton8.Text = "Copy"
-        Me.ToolStripButton9.Text = "Paste"
-        Me.ToolStripButton12.Text = "B"
-        Me.ToolStripButton13.Text = "I"
-        Me.ToolStripButton14.Text = "U"
-        Me.ToolStripButton15.Text = "S"
-        Me.ToolStripSplitButton1.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripMenuItem11, Me.ToolStripMenuItem12, Me.ToolStripMenuItem13, Me.ToolStripMenuItem14, Me.ToolStripMenuItem15, Me.ToolStripMenuItem16, Me.ToolStripMenuItem17, Me.ToolStripMenuItem18, Me.ToolStripMenuItem19, Me.OrangeToolStripMenuItem3, Me.MagentaToolStripMenuItem3, Me.ToolStripMenuItem20})
-        Me.ToolStripSplitButton1.Text = "Text color"
-        Me.ToolStripMenuItem11.Text = "Black"
-        Me.ToolStripMenuItem12.Text = "White"
-        Me.ToolStripMenuItem13.Text = "Yellow"
-        Me.ToolStripMenuItem14.Text = "Green"
-        Me.ToolStripMenuItem15.Text = "Purple"
-        Me.ToolStripMenuItem16.Text = "Blue"
-        Me.ToolStripMenuItem17.Text = "Red"
-        Me.ToolStripMenuItem18.Text = "Pink"
-        Me.ToolStripMenuItem19.Text = "Cyan"
-        Me.OrangeToolStripMenuItem3.Text = "Orange"
-        Me.MagentaToolStripMenuItem3.Text = "Magenta"
-        Me.ToolStripMenuItem20.Text = "Other..."
-        Me.ToolStripSplitButton2.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ArialToolStripMenuItem, Me.TimesNewRomanToolStripMenuItem, Me.CalibriToolStripMenuItem, Me.SegoeToolStripMenuItem, Me.MicrosoftSanSerifToolStripMenuItem, Me.SomeElseToolStripMenuItem})
-        Me.ToolStripSplitButton2.Text = "Font"
-        Me.ArialToolStripMenuItem.Text = "Arial"
-        Me.TimesNewRomanToolStripMenuItem.Text = "Times New Roman"
-        Me.CalibriToolStripMenuItem.Text = "Calibri"
-        Me.SegoeToolStripMenuItem.Text = "Segoe"
-        Me.MicrosoftSanSerifToolStripMenuItem.Text = "Microsoft Sans Serif"
-        Me.SomeElseToolStripMenuItem.Text = "Some else..."
-        Me.ToolStripSplitButton3.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripMenuItem1, Me.ToolStripMenuItem2, Me.ToolStripMenuItem3, Me.ToolStripMenuItem4, Me.ToolStripMenuItem5, Me.ToolStripMenuItem6, Me.ToolStripMenuItem7, Me.ToolStripMenuItem8, Me.ToolStripMenuItem9, Me.OrangeToolStripMenuItem2, Me.MagentaToolStripMenuItem2, Me.ToolStripMenuItem10})
-        Me.ToolStripSplitButton3.Text = "Highlight"
-        Me.ToolStripMenuItem1.Text = "Black"
-        Me.ToolStripMenuItem2.Text = "White"
-        Me.ToolStripMenuItem3.Text = "Yellow"
-        Me.ToolStripMenuItem4.Text = "Green"
-        Me.ToolStripMenuItem5.Text = "Purple"
-        Me.ToolStripMenuItem6.Text = "Blue"
-        Me.ToolStripMenuItem7.Text = "Red"
-        Me.ToolStripMenuItem8.Text = "Pink"
-        Me.ToolStripMenuItem9.Text = "Cyan"
-        Me.OrangeToolStripMenuItem2.Text = "Orange"
-        Me.MagentaToolStripMenuItem2.Text = "Magenta"
-        Me.ToolStripMenuItem10.Text = "Other..."
-        Me.ToolStripButton17.Text = "Image"
-        Me.ToolStripButton18.Text = "Date"
-
-        Me.RichTextBox1.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.RichTextBox1.HideSelection = False
-        Me.ClientSize = New System.Drawing.Size(1050, 500)
-        Me.Controls.Add(Me.RichTextBox1)
-        Me.Controls.Add(Me.ToolStrip1)
-        Me.Controls.Add(Me.MenuStrip2)
-        Me.MainMenuStrip = Me.MenuStrip2
-        Me.Text = "Bell Write"
-        Me.MenuStrip2.ResumeLayout(False)
-        Me.MenuStrip2.PerformLayout()
-        Me.ToolStrip1.ResumeLayout(False)
-        Me.ToolStrip1.PerformLayout()
-        Me.ResumeLayout(False)
-        Me.PerformLayout()
-
+    Private Sub ToolStripButton12_Click(sender As System.Object, e As System.EventArgs) _
+        Handles ToolStripButton12.Click
+        ' A selection of mixed fonts has no SelectionFont, so there is no one style to toggle.
+        If RichTextBox1.SelectionFont Is Nothing Then Exit Sub
+        With RichTextBox1
+            ' With Option Strict off, the masked FontStyle becomes a Boolean. Any nonzero result
+            ' means the style is set.
+            If .SelectionFont.Style And FontStyle.Bold Then
+                ' And Not clears only the bold bit and keeps the others. For example, Bold|Italic
+                ' is 1|2 = 3, and 3 And Not 1 = 2, which leaves Italic.
+                .SelectionFont = New Font(.SelectionFont, .SelectionFont.Style And Not FontStyle.Bold)
+                ' The toolbar button and the menu item are set to the same state, so whichever one
+                ' is clicked, both show the current style.
+                ToolStripButton12.CheckState = CheckState.Unchecked
+                BoldTextToolStripMenuItem.CheckState = CheckState.Unchecked
+            Else
+                .SelectionFont = New Font(RichTextBox1.SelectionFont, .SelectionFont.Style Or FontStyle.Bold)
+                ToolStripButton12.CheckState = CheckState.Checked
+                BoldTextToolStripMenuItem.CheckState = CheckState.Checked
+            End If
+            ' Focus returns to the text box after a toolbar or menu click, so the user can keep
+            ' typing.
+            .Focus()
+        End With
     End Sub
 
 
     ''' <summary>
-    ''' WithEvents is what lets Handles clauses attach to these fields. Assigning a new object to
-    ''' one moves its handlers to that object, and setting it to Nothing detaches them.
+    ''' This is the same as ToolStripButton12_Click. Change both together so the two entry points
+    ''' behave alike.
     ''' </summary>
-    Friend WithEvents TextBox2 As System.Windows.Forms.TextBox
-    Friend WithEvents ColorDialog2 As System.Windows.Forms.ColorDialog
-    Friend WithEvents TextBox3 As System.Windows.Forms.TextBox
+    Private Sub BoldTextToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) _
+        Handles BoldTextToolStripMenuItem.Click
+
+        If RichTextBox1.SelectionFont Is Nothing Then Exit Sub
+        With RichTextBox1
+            If .SelectionFont.Style And FontStyle.Bold Then
+                .SelectionFont = New Font(.SelectionFont, .SelectionFont.Style And Not FontStyle.Bold)
+                ToolStripButton12.CheckState = CheckState.Unchecked
+                BoldTextToolStripMenuItem.CheckState = CheckState.Unchecked
+            Else
+                .SelectionFont = New Font(RichTextBox1.SelectionFont, .SelectionFont.Style Or FontStyle.Bold)
+                ToolStripButton12.CheckState = CheckState.Checked
+                BoldTextToolStripMenuItem.CheckState = CheckState.Checked
+            End If
+            .Focus()
+        End With
+    End Sub
+
+    Private Sub ItalicTextToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) _
+        Handles ItalicTextToolStripMenuItem.Click
+        If RichTextBox1.SelectionFont Is Nothing Then Exit Sub
+        'Make the text IrteMILks
+        With RichTextBox1
+            If .SelectionFont.Style And FontStyle.Italic Then
+                .SelectionFont = New Font(.SelectionFont, .SelectionFont.Style And Not FontStyle.Italic)
+                ItalicTextToolStripMenuItem.CheckState = CheckState.Unchecked
+                ToolStripButton13.CheckState = CheckState.Unchecked
+            Else
+                .SelectionFont = New Font(RichTextBox1.SelectionFont, .SelectionFont.Style Or FontStyle.Italic)
+                ToolStripButton13.CheckState = CheckState.Checked
+                ItalicTextToolStripMenuItem.CheckState = CheckState.Checked
+
+            End If
+            .Focus()
+        End With
+    End Sub
+
+
     ''' <summary>
-    ''' Each ColorDialog keeps its own Color and CustomColors for as long as the form lives, so a
-    ''' choice made in one does not show up in the other.
+    ''' This is the same as ItalicTextToolStripMenuItem_Click. Keep the two in step.
     ''' </summary>
-    Friend WithEvents ColorDialog1 As System.Windows.Forms.ColorDialog
-    Friend WithEvents FontDialog1 As System.Windows.Forms.FontDialog
-    Friend WithEvents PrintDialog1 As System.Windows.Forms.PrintDialog
-    Friend WithEvents PageSetupDialog1 As System.Windows.Forms.PageSetupDialog
-    Friend WithEvents PrintPreviewDialog1 As System.Windows.Forms.PrintPreviewDialog
+    Private Sub ToolStripButton13_Click(sender As System.Object, e As System.EventArgs) _
+        Handles ToolStripButton13.Click
+        If RichTextBox1.SelectionFont Is Nothing Then Exit Sub
+        'Make the text IrteMILks
+        With RichTextBox1
+            If .SelectionFont.Style And FontStyle.Italic Then
+                .SelectionFont = New Font(.SelectionFont, .SelectionFont.Style And Not FontStyle.Italic)
+                ItalicTextToolStripMenuItem.CheckState = CheckState.Unchecked
+                ToolStripButton13.CheckState = CheckState.Unchecked
+            Else
+                .SelectionFont = New Font(RichTextBox1.SelectionFont, .SelectionFont.Style Or FontStyle.Italic)
+                ToolStripButton13.CheckState = CheckState.Checked
+                ItalicTextToolStripMenuItem.CheckState = CheckState.Checked
+            End If
+            .Focus()
+        End With
+    End Sub
+
+
+
+
+    Private Sub ToolStripButton14_Click(sender As System.Object, e As System.EventArgs) _
+        Handles ToolStripButton14.Click
+        If RichTextBox1.SelectionFont Is Nothing Then Exit Sub
+        'Underlines, with a different method!
+        If RichTextBox1.SelectionFont.Style And FontStyle.Underline Then
+            RichTextBox1.SelectionFont = New Font(RichTextBox1.SelectionFont, RichTextBox1.SelectionFont.Style And Not FontStyle.Underline)
+            ToolStripButton14.CheckState = CheckState.Unchecked
+            UnderLineTextToolStripMenuItem.CheckState = CheckState.Unchecked
+        Else
+            RichTextBox1.SelectionFont = New Font(RichTextBox1.SelectionFont, RichTextBox1.SelectionFont.Style Or FontStyle.Underline)
+            ToolStripButton14.CheckState = CheckState.Checked
+            UnderLineTextToolStripMenuItem.CheckState = CheckState.Checked
+        End If
+        RichTextBox1.Focus()
+
+    End Sub
+
     ''' <summary>
-    ''' The order of these declarations does not set the order of buttons on the toolbar or items in
-    ''' a menu. Placement comes from the Items and DropDownItems collections they are added to.
+    ''' This is the same as ToolStripButton14_Click. Keep the two in step.
     ''' </summary>
-    Friend WithEvents ToolStrip1 As System.Windows.Forms.ToolStrip
-    Friend WithEvents ToolStripButton1 As System.Windows.Forms.ToolStripButton
-    Friend WithEvents ToolStripButton2 As System.Windows.Forms.ToolStripButton
-    Friend WithEvents MenuStrip2 As System.Windows.Forms.MenuStrip
-    Friend WithEvents FileToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents OpenToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents SaveToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents TextBasicsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents TextStyleToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents WriteToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents AddImageToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents AddDateAndTimeToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents HelpToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents HowCanIPrintMyDocumentToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents WhatIsItABldFileToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents WhyDidMyImageQuilityReducedWhenMinimisingItToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents AboutBellWriteToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents RichTextBox1 As System.Windows.Forms.RichTextBox
-    Friend WithEvents MakeTheTextRighttoleftToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents MakeTheTextLefttorightToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents SearchTextInTheDocumentToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents BulletlistTheTextWhenPressingEnterToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents CutTheSelectedTextToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents CopyTheSelectedTextToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents PasteTextToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents TextHighlightToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents TextColorToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents BoldTextToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ItalicTextToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents UnderLineTextToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents StrikeoutTextToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents SelectTextFontToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents TextBox1 As System.Windows.Forms.TextBox
-    Friend WithEvents ToolStripButton3 As System.Windows.Forms.ToolStripButton
-    Friend WithEvents ToolStripButton4 As System.Windows.Forms.ToolStripButton
-    Friend WithEvents ToolStripButton5 As System.Windows.Forms.ToolStripButton
-    Friend WithEvents ToolStripButton6 As System.Windows.Forms.ToolStripButton
-    Friend WithEvents ToolStripButton7 As System.Windows.Forms.ToolStripButton
-    Friend WithEvents ToolStripButton8 As System.Windows.Forms.ToolStripButton
-    Friend WithEvents ToolStripButton9 As System.Windows.Forms.ToolStripButton
-    Friend WithEvents ToolStripButton12 As System.Windows.Forms.ToolStripButton
-    Friend WithEvents ToolStripButton13 As System.Windows.Forms.ToolStripButton
-    Friend WithEvents ToolStripButton14 As System.Windows.Forms.ToolStripButton
-    Friend WithEvents ToolStripButton15 As System.Windows.Forms.ToolStripButton
-    Friend WithEvents ToolStripButton17 As System.Windows.Forms.ToolStripButton
-    Friend WithEvents ToolStripButton18 As System.Windows.Forms.ToolStripButton
-    Friend WithEvents ToolStripSplitButton1 As System.Windows.Forms.ToolStripSplitButton
+    Private Sub UnderLineTextToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) _
+        Handles UnderLineTextToolStripMenuItem.Click
+        If RichTextBox1.SelectionFont Is Nothing Then Exit Sub
+        'Underlines, with a different method!
+        If RichTextBox1.SelectionFont.Style And FontStyle.Underline Then
+            RichTextBox1.SelectionFont = New Font(RichTextBox1.SelectionFont, RichTextBox1.SelectionFont.Style And Not FontStyle.Underline)
+            ToolStripButton14.CheckState = CheckState.Unchecked
+            UnderLineTextToolStripMenuItem.CheckState = CheckState.Unchecked
+        Else
+            RichTextBox1.SelectionFont = New Font(RichTextBox1.SelectionFont, RichTextBox1.SelectionFont.Style Or FontStyle.Underline)
+            ToolStripButton14.CheckState = CheckState.Checked
+            UnderLineTextToolStripMenuItem.CheckState = CheckState.Checked
+        End If
+        RichTextBox1.Focus()
+
+    End Sub
+
+    Private Sub StrikeoutTextToolStripMenuItem_Click(sender As Object, e As EventArgs) _
+        Handles StrikeoutTextToolStripMenuItem.Click, ToolStripButton15.Click
+        If RichTextBox1.SelectionFont Is Nothing Then Exit Sub
+        With RichTextBox1
+            If .SelectionFont.Style And FontStyle.Strikeout Then
+                .SelectionFont = New Font(.SelectionFont, .SelectionFont.Style And Not FontStyle.Strikeout)
+                StrikeoutTextToolStripMenuItem.CheckState = CheckState.Unchecked
+                ToolStripButton15.CheckState = CheckState.Unchecked
+            Else
+                ' Or adds strikeout to the styles already present. For example, Bold (1) Or
+                ' Strikeout (8) = 9.
+                .SelectionFont = New Font(.SelectionFont, .SelectionFont.Style Or FontStyle.Strikeout)
+                StrikeoutTextToolStripMenuItem.CheckState = CheckState.Checked
+                ToolStripButton15.CheckState = CheckState.Checked
+            End If
+            .Focus()
+        End With
+    End Sub
+
+
     ''' <summary>
-    ''' Renaming any of these numbered fields breaks every Handles clause that names it, so rename
-    ''' through the designer and the handlers together.
+    ''' Every text colour but Orange and Other..., from the menu and the toolbar. The caption is the
+    ''' colour's name.
     ''' </summary>
-    Friend WithEvents ToolStripMenuItem11 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem12 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem13 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem14 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem15 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem16 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem17 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem18 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem19 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem20 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents BlackToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents WhiteToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents YellowToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents GreenToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents PurpleToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents BlueToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents RedToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents PinkToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents CyanToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents OtherToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripSplitButton2 As System.Windows.Forms.ToolStripSplitButton
-    Friend WithEvents ArialToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents TimesNewRomanToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents CalibriToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents SegoeToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents SomeElseToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripSplitButton3 As System.Windows.Forms.ToolStripSplitButton
-    Friend WithEvents ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem3 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem4 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem5 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem6 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem7 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem8 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem9 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem10 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem21 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem22 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem23 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem24 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem25 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem26 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem27 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem28 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem29 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem30 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents OrangeToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents MagentaToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Private Sub BlackToolStripMenuItem_Click(sender As Object, e As EventArgs) _
+        Handles BlackToolStripMenuItem.Click, ToolStripMenuItem11.Click, WhiteToolStripMenuItem.Click, ToolStripMenuItem12.Click,
+        YellowToolStripMenuItem.Click, ToolStripMenuItem13.Click, GreenToolStripMenuItem.Click, ToolStripMenuItem14.Click,
+        PurpleToolStripMenuItem.Click, ToolStripMenuItem15.Click, BlueToolStripMenuItem.Click, ToolStripMenuItem16.Click,
+        RedToolStripMenuItem.Click, ToolStripMenuItem17.Click, PinkToolStripMenuItem.Click, ToolStripMenuItem18.Click,
+        CyanToolStripMenuItem.Click, ToolStripMenuItem19.Click, MagentaToolStripMenuItem1.Click, MagentaToolStripMenuItem3.Click
+        RichTextBox1.SelectionColor = Color.FromName(sender.Text)
+        RichTextBox1.Focus()
+    End Sub
+
+    Private Sub OtherToolStripMenuItem_Click(sender As Object, e As EventArgs) _
+        Handles OtherToolStripMenuItem.Click, ToolStripMenuItem20.Click
+        If ColorDialog1.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
+            RichTextBox1.SelectionColor = ColorDialog1.Color
+        End If
+        RichTextBox1.Focus()
+    End Sub
+
     ''' <summary>
-    ''' Field names must be unique within the class, so repeated captions such as Magenta and Orange
-    ''' get numeric suffixes. Each one is a separate item that needs its own handler or a shared
-    ''' Handles list.
+    ''' Every highlight colour but Other..., from the menu and the toolbar, named by its caption.
     ''' </summary>
-    Friend WithEvents MagentaToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents MicrosoftSanSerifToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem31 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem32 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem33 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem34 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem35 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem36 As System.Windows.Forms.ToolStripMenuItem
+    Private Sub ToolStripMenuItem21_Click(sender As Object, e As EventArgs) _
+        Handles ToolStripMenuItem21.Click, ToolStripMenuItem1.Click, ToolStripMenuItem22.Click, ToolStripMenuItem2.Click,
+        ToolStripMenuItem23.Click, ToolStripMenuItem3.Click, ToolStripMenuItem24.Click, ToolStripMenuItem4.Click,
+        ToolStripMenuItem25.Click, ToolStripMenuItem5.Click, ToolStripMenuItem26.Click, ToolStripMenuItem6.Click,
+        ToolStripMenuItem27.Click, ToolStripMenuItem7.Click, ToolStripMenuItem28.Click, ToolStripMenuItem8.Click,
+        ToolStripMenuItem29.Click, ToolStripMenuItem9.Click, OrangeToolStripMenuItem.Click, OrangeToolStripMenuItem2.Click,
+        MagentaToolStripMenuItem.Click, MagentaToolStripMenuItem2.Click
+        RichTextBox1.SelectionBackColor = Color.FromName(sender.Text)
+        RichTextBox1.Focus()
+    End Sub
+
+    Private Sub ToolStripMenuItem30_Click(sender As Object, e As EventArgs) _
+        Handles ToolStripMenuItem30.Click, ToolStripMenuItem10.Click
+        If ColorDialog2.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
+            RichTextBox1.SelectionBackColor = ColorDialog2.Color
+        End If
+        RichTextBox1.Focus()
+    End Sub
+
     ''' <summary>
-    ''' MagentaToolStripMenuItem2, OrangeToolStripMenuItem1 and the later suffixed items are
-    ''' distinct objects. Changing one item's caption or checked state leaves the others unchanged.
+    ''' Every font but Some else..., from the menu and the toolbar. The size and style stay.
     ''' </summary>
-    Friend WithEvents MagentaToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents OrangeToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents OrangeToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents MagentaToolStripMenuItem3 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents OrangeToolStripMenuItem3 As System.Windows.Forms.ToolStripMenuItem
+    Private Sub ArialToolStripMenuItem_Click(sender As Object, e As EventArgs) _
+        Handles ArialToolStripMenuItem.Click, ToolStripMenuItem31.Click, TimesNewRomanToolStripMenuItem.Click, ToolStripMenuItem32.Click,
+        CalibriToolStripMenuItem.Click, ToolStripMenuItem33.Click, SegoeToolStripMenuItem.Click, ToolStripMenuItem34.Click,
+        MicrosoftSanSerifToolStripMenuItem.Click, ToolStripMenuItem35.Click
+        If RichTextBox1.SelectionFont Is Nothing Then Exit Sub
+        Dim family As String = sender.Text
+        ' The caption Segoe stands for the family Segoe UI.
+        If family = "Segoe" Then family = "Segoe UI"
+        With RichTextBox1
+            .SelectionFont = New Font(family, .SelectionFont.Size, .SelectionFont.Style)
+            .Focus()
+        End With
+    End Sub
+
+    Private Sub SomeElseToolStripMenuItem_Click(sender As Object, e As EventArgs) _
+        Handles SomeElseToolStripMenuItem.Click, ToolStripMenuItem36.Click
+        FontDialog1.Font = RichTextBox1.SelectionFont
+        If FontDialog1.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
+            RichTextBox1.SelectionFont = FontDialog1.Font
+        End If
+        RichTextBox1.Focus()
+    End Sub
+
+    Private Sub AddImageToolStripMenuItem_Click(sender As Object, e As EventArgs) _
+        Handles AddImageToolStripMenuItem.Click, ToolStripButton17.Click
+        Dim openFileDialog1 As New OpenFileDialog()
+        openFileDialog1.Filter = "Images (*.bmp;*.gif;*.jpg;*.jpeg;*.png)|*.bmp;*.gif;*.jpg;*.jpeg;*.png"
+        If openFileDialog1.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
+            ' The picture goes in at the caret through the clipboard, as a pasted picture does.
+            Clipboard.SetImage(Image.FromFile(openFileDialog1.FileName))
+            RichTextBox1.Paste()
+        End If
+    End Sub
+
+    Private Sub AddDateAndTimeToolStripMenuItem_Click(sender As Object, e As EventArgs) _
+        Handles AddDateAndTimeToolStripMenuItem.Click, ToolStripButton18.Click
+        RichTextBox1.SelectedText = DateTime.Now.ToString()
+        RichTextBox1.Focus()
+    End Sub
+
+    Private Sub HowCanIPrintMyDocumentToolStripMenuItem_Click(sender As Object, e As EventArgs) _
+        Handles HowCanIPrintMyDocumentToolStripMenuItem.Click
+        MessageBox.Show("Bell Write has no print command. Save your document as a .rtf file and print it from a word processor.", sender.Text)
+    End Sub
+
+    Private Sub WhatIsItABldFileToolStripMenuItem_Click(sender As Object, e As EventArgs) _
+        Handles WhatIsItABldFileToolStripMenuItem.Click
+        MessageBox.Show("A .bwd file is a Bell Write Document. It holds the same rich text as an .rtf file.", sender.Text)
+    End Sub
+
+    Private Sub WhyDidMyImageQuilityReducedWhenMinimisingItToolStripMenuItem_Click(sender As Object, e As EventArgs) _
+        Handles WhyDidMyImageQuilityReducedWhenMinimisingItToolStripMenuItem.Click
+        MessageBox.Show("A picture made smaller loses pixels, and enlarging it again cannot bring them back. Insert the picture again at full size.", sender.Text)
+    End Sub
+
+    Private Sub AboutBellWriteToolStripMenuItem_Click(sender As Object, e As EventArgs) _
+        Handles AboutBellWriteToolStripMenuItem.Click
+        MessageBox.Show("Bell Write, a small rich-text word processor.", sender.Text)
+    End Sub
+
 End Class
