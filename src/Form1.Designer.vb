@@ -84,8 +84,8 @@ Partial Public Class Form1
         Me.AddDateAndTimeToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.HelpToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.HowCanIPrintMyDocumentToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.WhatIsItABldFileToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.WhyDidMyImageQuilityReducedWhenMinimisingItToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.WhatIsItABwdFileToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.WhyDidMyImageQualityReducedWhenMinimisingItToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.AboutBellWriteToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStrip1 = New System.Windows.Forms.ToolStrip()
         Me.ToolStripButton1 = New System.Windows.Forms.ToolStripButton()
@@ -119,7 +119,7 @@ Partial Public Class Form1
         Me.TimesNewRomanToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.CalibriToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.SegoeToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.MicrosoftSanSerifToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.MicrosoftSansSerifToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.SomeElseToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripSplitButton3 = New System.Windows.Forms.ToolStripSplitButton()
         Me.ToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
@@ -204,11 +204,11 @@ Partial Public Class Form1
         Me.WriteToolStripMenuItem.Text = "Write"
         Me.AddImageToolStripMenuItem.Text = "Add image"
         Me.AddDateAndTimeToolStripMenuItem.Text = "Add date and time"
-        Me.HelpToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.HowCanIPrintMyDocumentToolStripMenuItem, Me.WhatIsItABldFileToolStripMenuItem, Me.WhyDidMyImageQuilityReducedWhenMinimisingItToolStripMenuItem, Me.AboutBellWriteToolStripMenuItem})
+        Me.HelpToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.HowCanIPrintMyDocumentToolStripMenuItem, Me.WhatIsItABwdFileToolStripMenuItem, Me.WhyDidMyImageQualityReducedWhenMinimisingItToolStripMenuItem, Me.AboutBellWriteToolStripMenuItem})
         Me.HelpToolStripMenuItem.Text = "Help"
         Me.HowCanIPrintMyDocumentToolStripMenuItem.Text = "How can I print my document?"
-        Me.WhatIsItABldFileToolStripMenuItem.Text = "What is a .bwd file?"
-        Me.WhyDidMyImageQuilityReducedWhenMinimisingItToolStripMenuItem.Text = "Why did my image quality reduce when minimising it?"
+        Me.WhatIsItABwdFileToolStripMenuItem.Text = "What is a .bwd file?"
+        Me.WhyDidMyImageQualityReducedWhenMinimisingItToolStripMenuItem.Text = "Why did my image quality reduce when minimising it?"
         Me.AboutBellWriteToolStripMenuItem.Text = "About Bell Write"
         Me.ToolStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripButton1, Me.ToolStripButton2, Me.ToolStripButton3, Me.ToolStripButton4, Me.ToolStripButton5, Me.ToolStripButton6, Me.ToolStripButton7, Me.ToolStripButton8, Me.ToolStripButton9, Me.ToolStripButton12, Me.ToolStripButton13, Me.ToolStripButton14, Me.ToolStripButton15, Me.ToolStripSplitButton1, Me.ToolStripSplitButton2, Me.ToolStripSplitButton3, Me.ToolStripButton17, Me.ToolStripButton18})
         Me.ToolStripButton1.Text = "Open"
@@ -239,13 +239,13 @@ Partial Public Class Form1
         Me.OrangeToolStripMenuItem3.Text = "Orange"
         Me.MagentaToolStripMenuItem3.Text = "Magenta"
         Me.ToolStripMenuItem20.Text = "Other..."
-        Me.ToolStripSplitButton2.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ArialToolStripMenuItem, Me.TimesNewRomanToolStripMenuItem, Me.CalibriToolStripMenuItem, Me.SegoeToolStripMenuItem, Me.MicrosoftSanSerifToolStripMenuItem, Me.SomeElseToolStripMenuItem})
+        Me.ToolStripSplitButton2.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ArialToolStripMenuItem, Me.TimesNewRomanToolStripMenuItem, Me.CalibriToolStripMenuItem, Me.SegoeToolStripMenuItem, Me.MicrosoftSansSerifToolStripMenuItem, Me.SomeElseToolStripMenuItem})
         Me.ToolStripSplitButton2.Text = "Font"
         Me.ArialToolStripMenuItem.Text = "Arial"
         Me.TimesNewRomanToolStripMenuItem.Text = "Times New Roman"
         Me.CalibriToolStripMenuItem.Text = "Calibri"
         Me.SegoeToolStripMenuItem.Text = "Segoe"
-        Me.MicrosoftSanSerifToolStripMenuItem.Text = "Microsoft Sans Serif"
+        Me.MicrosoftSansSerifToolStripMenuItem.Text = "Microsoft Sans Serif"
         Me.SomeElseToolStripMenuItem.Text = "Some else..."
         Me.ToolStripSplitButton3.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripMenuItem1, Me.ToolStripMenuItem2, Me.ToolStripMenuItem3, Me.ToolStripMenuItem4, Me.ToolStripMenuItem5, Me.ToolStripMenuItem6, Me.ToolStripMenuItem7, Me.ToolStripMenuItem8, Me.ToolStripMenuItem9, Me.OrangeToolStripMenuItem2, Me.MagentaToolStripMenuItem2, Me.ToolStripMenuItem10})
         Me.ToolStripSplitButton3.Text = "Highlight"
@@ -316,8 +316,8 @@ Partial Public Class Form1
     Friend WithEvents AddDateAndTimeToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents HelpToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents HowCanIPrintMyDocumentToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents WhatIsItABldFileToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents WhyDidMyImageQuilityReducedWhenMinimisingItToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents WhatIsItABwdFileToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents WhyDidMyImageQualityReducedWhenMinimisingItToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents AboutBellWriteToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents RichTextBox1 As System.Windows.Forms.RichTextBox
     Friend WithEvents MakeTheTextRighttoleftToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
@@ -408,7 +408,7 @@ Partial Public Class Form1
     ''' Handles list.
     ''' </summary>
     Friend WithEvents MagentaToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents MicrosoftSanSerifToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MicrosoftSansSerifToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripMenuItem31 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripMenuItem32 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripMenuItem33 As System.Windows.Forms.ToolStripMenuItem

@@ -393,7 +393,7 @@ Partial Public Class Form1
     Private Sub ArialToolStripMenuItem_Click(sender As Object, e As EventArgs) _
         Handles ArialToolStripMenuItem.Click, ToolStripMenuItem31.Click, TimesNewRomanToolStripMenuItem.Click, ToolStripMenuItem32.Click,
         CalibriToolStripMenuItem.Click, ToolStripMenuItem33.Click, SegoeToolStripMenuItem.Click, ToolStripMenuItem34.Click,
-        MicrosoftSanSerifToolStripMenuItem.Click, ToolStripMenuItem35.Click
+        MicrosoftSansSerifToolStripMenuItem.Click, ToolStripMenuItem35.Click
         If RichTextBox1.SelectionFont Is Nothing Then Exit Sub
         Dim family As String = sender.Text
         ' The caption Segoe stands for the family Segoe UI.
@@ -435,13 +435,13 @@ Partial Public Class Form1
         MessageBox.Show("Bell Write has no print command. Save your document as a .rtf file and print it from a word processor.", sender.Text)
     End Sub
 
-    Private Sub WhatIsItABldFileToolStripMenuItem_Click(sender As Object, e As EventArgs) _
-        Handles WhatIsItABldFileToolStripMenuItem.Click
+    Private Sub WhatIsItABwdFileToolStripMenuItem_Click(sender As Object, e As EventArgs) _
+        Handles WhatIsItABwdFileToolStripMenuItem.Click
         MessageBox.Show("A .bwd file is a Bell Write Document. It holds the same rich text as an .rtf file.", sender.Text)
     End Sub
 
-    Private Sub WhyDidMyImageQuilityReducedWhenMinimisingItToolStripMenuItem_Click(sender As Object, e As EventArgs) _
-        Handles WhyDidMyImageQuilityReducedWhenMinimisingItToolStripMenuItem.Click
+    Private Sub WhyDidMyImageQualityReducedWhenMinimisingItToolStripMenuItem_Click(sender As Object, e As EventArgs) _
+        Handles WhyDidMyImageQualityReducedWhenMinimisingItToolStripMenuItem.Click
         MessageBox.Show("A picture made smaller loses pixels, and enlarging it again cannot bring them back. Insert the picture again at full size.", sender.Text)
     End Sub
 

@@ -249,7 +249,7 @@ Public Class Form1Tests
                                  message = Ui.Message(box)
                                  box.Close()
                              End Sub)
-                   main.WhatIsItABldFileToolStripMenuItem.PerformClick()
+                   main.WhatIsItABwdFileToolStripMenuItem.PerformClick()
                    Assert.Equal("What is a .bwd file?", caption)
                    Assert.Contains("Bell Write Document", message)
                End Sub)
