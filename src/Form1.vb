@@ -117,8 +117,6 @@ Partial Public Class Form1
                     ' holds exactly what an .rtf file would.
                     System.IO.File.WriteAllText(saveFileDialog1.FileName, RichTextBox1.Rtf)
                 End If
-                Dim info As New System.IO.FileInfo(saveFileDialog1.FileName)
-
             End If
         End If
     End Sub
