@@ -150,9 +150,9 @@ Partial Public Class Form1
     End Sub
 
     Private Sub RichTextBox1_KeyPress(sender As System.Object, e As System.Windows.Forms.KeyPressEventArgs) Handles RichTextBox1.KeyPress
-        ' Character 13 is the carriage return that Enter sends. KeyPress runs before the line
-        ' break is inserted, so the bullet setting goes on the paragraph that holds the caret.
-        If Asc(e.KeyChar) = 13 Then
+        ' Enter sends a carriage return. KeyPress runs before the line break is inserted, so the
+        ' bullet setting goes on the paragraph that holds the caret.
+        If e.KeyChar = ControlChars.Cr Then
             ' The checked state of ToolStripButton6 is read on every Enter. It is the only flag
             ' that decides bullets.
             If ToolStripButton6.CheckState = CheckState.Checked Then
