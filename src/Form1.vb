@@ -62,7 +62,7 @@ Partial Public Class Form1
                     ' choice. Index 3 is the Text File entry only because of the order in the
                     ' Filter string. The save handler relies on the same order.
                     If openFileDialog1.FilterIndex = 3 Then
-                        '(A) If the selected filter index is 3 (from text), then read to rich text box.
+                        'If the selected filter index is 3 (from text), then read to rich text box.
                         'Otherwise (surely RTF), load as rich text
                         RichTextBox1.Text = System.IO.File.ReadAllText(openFileDialog1.FileName)
                     Else
@@ -243,7 +243,7 @@ Partial Public Class Form1
     Private Sub ItalicTextToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) _
         Handles ItalicTextToolStripMenuItem.Click
         If RichTextBox1.SelectionFont Is Nothing Then Exit Sub
-        'Make the text IrteMILks
+        'Make the text italic
         With RichTextBox1
             If .SelectionFont.Style And FontStyle.Italic Then
                 .SelectionFont = New Font(.SelectionFont, .SelectionFont.Style And Not FontStyle.Italic)
@@ -266,7 +266,7 @@ Partial Public Class Form1
     Private Sub ToolStripButton13_Click(sender As System.Object, e As System.EventArgs) _
         Handles ToolStripButton13.Click
         If RichTextBox1.SelectionFont Is Nothing Then Exit Sub
-        'Make the text IrteMILks
+        'Make the text italic
         With RichTextBox1
             If .SelectionFont.Style And FontStyle.Italic Then
                 .SelectionFont = New Font(.SelectionFont, .SelectionFont.Style And Not FontStyle.Italic)
